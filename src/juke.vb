@@ -6,9 +6,9 @@ Public Class juke
     Private Sub FillSongForm()
         songs.TxtArtist.Text = artistname
         songs.TxtAlbum.Text = albumname
-        ' The trailing "\" is needed because EsaminaAlbum appends "cover.jpg" straight onto this
+        ' The trailing separator is needed because EsaminaAlbum appends "cover.jpg" straight onto this
         ' path.
-        Call EsaminaAlbum(path & "\" & artistname & " - " & albumname & "\")
+        Call EsaminaAlbum(path & IO.Path.DirectorySeparatorChar & artistname & " - " & albumname & IO.Path.DirectorySeparatorChar)
     End Sub
     'Verifica se una Chiave è stata premuta per eseguire un operazione
     Private Sub Listbox_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ListBox.KeyDown
@@ -72,7 +72,7 @@ Public Class juke
         For Each percorso In Cartelle
             ' GetDirectories returns full paths, so removing the root leaves only the "Artist -
             ' Album" folder name.
-            risultato = Replace(percorso, path & "\", "")
+            risultato = Replace(percorso, path & IO.Path.DirectorySeparatorChar, "")
             ListBox.Items.Add(risultato)
         Next
     End Sub
@@ -100,7 +100,7 @@ Public Class juke
         For Each filemp3 In Files
             ' This prefix must match the albumroot built in FillSongForm exactly, or it stays in
             ' the track name.
-            risultatomp3 = Replace(filemp3, path & "\" & artistname & " - " & albumname & "\", "")
+            risultatomp3 = Replace(filemp3, path & IO.Path.DirectorySeparatorChar & artistname & " - " & albumname & IO.Path.DirectorySeparatorChar, "")
             lunghezza = risultatomp3.Length
             ' Drops the last four characters, the ".mp3" extension, so "Song.mp3" becomes "Song".
             nomecanzone = risultatomp3.Remove(lunghezza - 4, 4)
@@ -168,7 +168,7 @@ Public Class juke
 
     Private Sub ListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox.SelectedIndexChanged
         Dim stringa As String = CStr(ListBox.Items.Item(ListBox.SelectedIndex))
-        Dim coverdefinitiva As String = path & "\" & stringa & "\cover.jpg"
+        Dim coverdefinitiva As String = path & IO.Path.DirectorySeparatorChar & stringa & IO.Path.DirectorySeparatorChar & "cover.jpg"
         Dim valore, valore2, valore3 As Integer
         'Verifichiamo se esiste un cover.jpg per cambiare la visualizzazione
         'Quando vengono saltate con la tastiera le cartelle
