@@ -15,20 +15,21 @@ Public Class songs
             Else
                 Call Accoda(CStr(SongBox.SelectedItem))
             End If
+            'Con autoStart il player suona: le immagini di juke passano a play
+            juke.PicTape.Image = My.Resources.tapeanim
+            juke.PicPlay.Image = My.Resources.Play
+            juke.PicPausa.Image = My.Resources.Pause_no
+            juke.PicStop.Image = My.Resources.Stop_no
         ElseIf e.KeyCode = Keys.Escape Then
             'Chiudendo la Form la prossima apertura riparte da una lista vuota
             Me.Close()
         End If
     End Sub
-    'Aggiunge il brano alla playlist del player, che con autoStart comincia a suonare
+    'Aggiunge il brano alla playlist del player e ne mostra il nome
     Private Sub Accoda(ByVal nomecanzone As String)
         Dim filemp3 As String = path & IO.Path.DirectorySeparatorChar & artistname & " - " & albumname & IO.Path.DirectorySeparatorChar & nomecanzone & ".mp3"
         juke.AxWindowsMediaPlayer1.currentPlaylist.appendItem(juke.AxWindowsMediaPlayer1.newMedia(filemp3))
         plitem.Text = nomecanzone
         juke.plitem.Text = nomecanzone
-        juke.PicTape.Image = My.Resources.tapeanim
-        juke.PicPlay.Image = My.Resources.Play
-        juke.PicPausa.Image = My.Resources.Pause_no
-        juke.PicStop.Image = My.Resources.Stop_no
     End Sub
 End Class
