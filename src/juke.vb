@@ -82,6 +82,8 @@ Public Class juke
     Private Sub EsaminaAlbum(ByVal albumroot As String)
         'Verifichiamo la presenza della cover nella cartella principale dell'album-
         'Se la cover non è presente carichiamo l'immagine che indica l'assenza della cover
+        ' The cover shown so far is released first, so its file is not held open.
+        songs.CoverBox2.Image?.Dispose()
         If File.Exists(albumroot & "cover.jpg") Then
             ' Image.FromFile keeps the file open while the image is in use.
             songs.CoverBox2.Image = System.Drawing.Image.FromFile(albumroot & "cover.jpg")
@@ -172,18 +174,21 @@ Public Class juke
         Dim valore, valore2, valore3 As Integer
         'Verifichiamo se esiste un cover.jpg per cambiare la visualizzazione
         'Quando vengono saltate con la tastiera le cartelle
+        ' The cover shown so far is released first, so its file is not held open.
+        CoverBox.Image?.Dispose()
         If System.IO.File.Exists(coverdefinitiva) Then
             CoverBox.Image = System.Drawing.Image.FromFile(coverdefinitiva)
         Else
             CoverBox.Image = System.Drawing.Image.FromFile(nocoverp)
         End If
         'Individiamo le posizioni del trattino che ci separa Artist e Album
-        valore = stringa.IndexOf("-")
+        valore = stringa.IndexOf("-", stringa.IndexOf(" - ") + 1)
         valore2 = stringa.Length
         valore3 = valore2 - valore - 2
-        ' The split uses the first "-" and assumes " - " around it. For "Pink - Wall": length 11,
-        ' "-" at 5, artist = Substring(0, 4) = "Pink", album = Substring(7, 11 - 5 - 2 = 4) =
-        ' "Wall". A name with no "-" gives -1 here and Substring throws.
+        ' The split uses the "-" of the first " - ", so a "-" inside the artist's name is passed over.
+        ' For "Pink - Wall": length 11, "-" at 5, artist = Substring(0, 4) = "Pink", album =
+        ' Substring(7, 11 - 5 - 2 = 4) = "Wall". A name with no " - " falls back to its first "-";
+        ' one with no "-" gives -1 here and Substring throws.
         artistname = stringa.Substring(0, valore - 1)
         albumname = stringa.Substring(valore + 2, valore3)
     End Sub

@@ -22,6 +22,8 @@ Public Class songs
             juke.PicStop.Image = My.Resources.Stop_no
         ElseIf e.KeyCode = Keys.Escape Then
             'Chiudendo la Form la prossima apertura riparte da una lista vuota
+            'La copertina non si libera con la Form: la rilasciamo perché il file non resti aperto
+            CoverBox2.Image.Dispose()
             Me.Close()
         End If
     End Sub

@@ -14,6 +14,7 @@ Public Class JukeTests
         File.WriteAllBytes(Combina("Pink - Wall", "Two.mp3"), New Byte() {})
         Directory.CreateDirectory(Combina("Beck - Odelay"))
         File.WriteAllBytes(Combina("Beck - Odelay", "Devils.mp3"), New Byte() {})
+        Directory.CreateDirectory(Combina("Jay-Z - Blueprint"))
         DeckBoxApp.variabili_globali.path = cartella
         DeckBoxApp.variabili_globali.nocoverp = Combina("NoCover.Jpg")
         j = DeckBoxApp.My.Forms.juke
@@ -60,7 +61,7 @@ Public Class JukeTests
 
     <Fact>
     Public Sub AlbumListShowsFoldersAndFollowsTheSelection()
-        Assert.Equal({"Beck - Odelay", "Pink - Wall"}, j.ListBox.Items.Cast(Of String).OrderBy(Function(x) x))
+        Assert.Equal({"Beck - Odelay", "Jay-Z - Blueprint", "Pink - Wall"}, j.ListBox.Items.Cast(Of String).OrderBy(Function(x) x))
         Assert.Equal(0, j.ListBox.SelectedIndex)
         Scegli("Pink - Wall")
         Assert.Equal(8, j.CoverBox.Image.Width)
@@ -70,6 +71,9 @@ Public Class JukeTests
         Assert.Equal(4, j.CoverBox.Image.Width)
         Assert.Equal("Beck", DeckBoxApp.variabili_globali.artistname)
         Assert.Equal("Odelay", DeckBoxApp.variabili_globali.albumname)
+        Scegli("Jay-Z - Blueprint")
+        Assert.Equal("Jay-Z", DeckBoxApp.variabili_globali.artistname)
+        Assert.Equal("Blueprint", DeckBoxApp.variabili_globali.albumname)
     End Sub
 
     <Fact>
