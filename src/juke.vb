@@ -171,7 +171,7 @@ Public Class juke
     Private Sub ListBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox.SelectedIndexChanged
         Dim stringa As String = CStr(ListBox.Items.Item(ListBox.SelectedIndex))
         Dim coverdefinitiva As String = path & IO.Path.DirectorySeparatorChar & stringa & IO.Path.DirectorySeparatorChar & "cover.jpg"
-        Dim valore, valore2, valore3 As Integer
+        Dim posizionetrattino, lunghezza, lunghezzaalbum As Integer
         'Verifichiamo se esiste un cover.jpg per cambiare la visualizzazione
         'Quando vengono saltate con la tastiera le cartelle
         ' The cover shown so far is released first, so its file is not held open.
@@ -182,15 +182,15 @@ Public Class juke
             CoverBox.Image = System.Drawing.Image.FromFile(nocoverp)
         End If
         'Individiamo le posizioni del trattino che ci separa Artist e Album
-        valore = stringa.IndexOf("-", stringa.IndexOf(" - ") + 1)
-        valore2 = stringa.Length
-        valore3 = valore2 - valore - 2
+        posizionetrattino = stringa.IndexOf("-", stringa.IndexOf(" - ") + 1)
+        lunghezza = stringa.Length
+        lunghezzaalbum = lunghezza - posizionetrattino - 2
         ' The split uses the "-" of the first " - ", so a "-" inside the artist's name is passed over.
         ' For "Pink - Wall": length 11, "-" at 5, artist = Substring(0, 4) = "Pink", album =
         ' Substring(7, 11 - 5 - 2 = 4) = "Wall". A name with no " - " falls back to its first "-";
         ' one with no "-" gives -1 here and Substring throws.
-        artistname = stringa.Substring(0, valore - 1)
-        albumname = stringa.Substring(valore + 2, valore3)
+        artistname = stringa.Substring(0, posizionetrattino - 1)
+        albumname = stringa.Substring(posizionetrattino + 2, lunghezzaalbum)
     End Sub
 
 End Class
