@@ -113,7 +113,7 @@ Public Class juke
         songs.SongBox.Items.Add(allalbum)
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub juke_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Controlliamo l'esistenza delle variabili Path e NoCoverp
         'La root principale è definita dalla variabile globale path
         If Not Directory.Exists(path) Then
